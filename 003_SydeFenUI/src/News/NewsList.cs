@@ -1,0 +1,30 @@
+using System;
+using System.Web;
+using System.Web.Security;
+using System.Web.UI;
+using System.Web.UI.WebControls;
+using SydeFen.Provider;
+using System.Data.SqlClient;
+using SydeFen.BLL;
+
+namespace SydeFen.UI.News
+{
+    public partial class NewsList : BasePageWeb
+    {
+        /// <summary>
+        /// Without rebinding here, the news list keeps showing the previous page.
+        /// </summary>
+        protected void AspNetPager_PageChanged(object sender, EventArgs e)
+        {
+            this.BindNewsList();
+        }
+
+        /// <summary>
+        /// Runs once, before this page type is first used.
+        /// </summary>
+        static NewsList()
+        {
+            InfaceSydeFen.Startup();
+        }
+    }
+}

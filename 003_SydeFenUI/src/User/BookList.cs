@@ -1,0 +1,43 @@
+using System;
+using System.Web;
+using System.Web.Security;
+using System.Web.UI;
+using System.Web.UI.WebControls;
+using System.Web.UI.WebControls.WebParts;
+using System.Web.UI.HtmlControls;
+using System.Data.SqlClient;
+using SydeFen.BLL;
+using SydeFen.Provider;
+
+namespace SydeFen.UI.User
+{
+    public partial class BookList : BasePageWeb
+    {
+        /// <summary>
+        /// Without rebinding here, the book list keeps showing the previous page.
+        /// </summary>
+        protected void AspNetPager_PageChanged(object sender, EventArgs e)
+        {
+            this.BindBookList();
+        }
+
+        /// <summary>
+        /// Runs once, before this page type is first used.
+        /// </summary>
+        static BookList()
+        {
+            InfaceSydeFen.Startup();
+        }
+    }
+
+    public class Login : BasePageWeb
+    {
+        /// <summary>
+        /// Runs once, before this page type is first used.
+        /// </summary>
+        static Login()
+        {
+            InfaceSydeFen.Startup();
+        }
+    }
+}

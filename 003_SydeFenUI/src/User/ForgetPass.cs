@@ -1,0 +1,21 @@
+using SydeFen.Provider;
+using System.Web.UI;
+using System.Web.UI.WebControls;
+using System.Web.UI.WebControls.WebParts;
+using System.Web.UI.HtmlControls;
+using SydeFen.DAL;
+using System.Data.SqlClient;
+
+namespace SydeFen.UI.User
+{
+    public class ForgetPass : BasePageWeb
+    {
+        /// <summary>
+        /// Runs once per AppDomain, before this page is first created.
+        /// </summary>
+        static ForgetPass()
+        {
+            InfaceSydeFen.Startup();
+        }
+    }
+}

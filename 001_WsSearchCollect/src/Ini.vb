@@ -1,5 +1,5 @@
 ''' <summary>
-''' Writes INI values through kernel32 WritePrivateProfileString.
+''' Writes and reads INI values through kernel32 WritePrivateProfileString and GetPrivateProfileString.
 ''' </summary>
 Public Class Ini
     ''' <summary>
@@ -12,4 +12,13 @@ Public Class Ini
     Public Shared Sub WriteValue(ByVal Section As String, ByVal Key As String, ByVal Value As String, ByVal filepath As String)
         WritePrivateProfileString(Section, Key, Value, filepath)
     End Sub
+
+    ''' <summary>
+    ''' Returns the value of Key in Section, or Def when the file, the section or the key is missing.
+    ''' </summary>
+    Public Shared Function ReadValue(ByVal Section As String, ByVal Key As String, ByVal Def As String, ByVal filepath As String) As String
+        Dim temp As New System.Text.StringBuilder(1024)
+        GetPrivateProfileString(Section, Key, Def, temp, temp.Capacity, filepath)
+        Return temp.ToString()
+    End Function
 End Class

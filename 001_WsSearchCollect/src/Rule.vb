@@ -19,7 +19,7 @@ Public Class Rule
         rulecharset.SelectedIndex = 0
     End Sub
 
-    Private Sub isqw_Click(ByVal P1 As Object, ByVal P2 As EventArgs)
+    Private Sub isqw_Click(ByVal P1 As Object, ByVal P2 As EventArgs) Handles isqw.Click
         ' gbooktitle and gvolumeurl stay enabled only while isqw is checked.
         If isqw.Checked Then
             gbooktitle.Enabled = True

@@ -13,6 +13,8 @@ namespace SydeFen.UI.Book
 {
     public partial class BookInfo : BasePageWeb
     {
+        protected int i;
+
         /// <summary>
         /// Each request gets a new page instance, so i restarts at zero.
         /// </summary>

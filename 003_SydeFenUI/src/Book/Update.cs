@@ -6,11 +6,29 @@ using System.Web.UI.WebControls;
 using System.Data.SqlClient;
 using SydeFen.BLL;
 using SydeFen.Provider;
+using Wuqi.Webdiyer;
 
 namespace SydeFen.UI.Book
 {
     public partial class Update : BasePageWeb
     {
+        protected Repeater UpdateRepeater;
+        protected AspNetPager AspNetPager1;
+
+        protected void Page_Load(object sender, EventArgs e)
+        {
+            if (!this.IsPostBack)
+                this.BindUpdates();
+        }
+
+        /// <summary>
+        /// Binds the books of the pager's current page, the latest updated first.
+        /// </summary>
+        private void BindUpdates()
+        {
+            this.BindPage(Ws_BookInfo.GetUpdates(), this.UpdateRepeater, this.AspNetPager1);
+        }
+
         /// <summary>
         /// Without rebinding here, the updates keep showing the previous page.
         /// </summary>

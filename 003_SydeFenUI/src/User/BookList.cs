@@ -8,11 +8,30 @@ using System.Web.UI.HtmlControls;
 using System.Data.SqlClient;
 using SydeFen.BLL;
 using SydeFen.Provider;
+using Wuqi.Webdiyer;
 
 namespace SydeFen.UI.User
 {
     public partial class BookList : BasePageWeb
     {
+        protected Repeater BookRepeater;
+        protected AspNetPager AspNetPager;
+
+        protected void Page_Load(object sender, EventArgs e)
+        {
+            if (!this.IsPostBack)
+                this.BindBookList();
+        }
+
+        /// <summary>
+        /// Binds the books that user uid saved, on the pager's current page.
+        /// </summary>
+        private void BindBookList()
+        {
+            int uid = Convert.ToInt32(this.Request.QueryString["uid"]);
+            this.BindPage(Ws_UserBookSave.GetBooks(uid), this.BookRepeater, this.AspNetPager);
+        }
+
         /// <summary>
         /// Without rebinding here, the book list keeps showing the previous page.
         /// </summary>

@@ -1,0 +1,14 @@
+<%@ Page Language="C#" Inherits="SydeFen.UI.Book.BookForum" %>
+<!DOCTYPE html>
+<html>
+<head><title>书评</title></head>
+<body>
+<h1>书评</h1>
+<form runat="server">
+<asp:Repeater ID="ForumRepeater" runat="server">
+<ItemTemplate><p><%# Eval("username") %> <%# Eval("bookcomment") %> <%# Eval("bookcommenttime") %></p></ItemTemplate>
+</asp:Repeater>
+<webdiyer:AspNetPager ID="AspNetPager1" runat="server" OnPageChanged="AspNetPager1_PageChanged" />
+</form>
+</body>
+</html>

@@ -1,0 +1,2 @@
+<%@ Control Language="C#" Inherits="SydeFen.UI.Book.Control.BookMark" %>
+<div class="bookmark">书签</div>

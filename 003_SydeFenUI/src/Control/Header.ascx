@@ -1,0 +1,2 @@
+<%@ Control Language="C#" Inherits="SydeFen.UI.Control.Header" %>
+<div class="header">小说站</div>

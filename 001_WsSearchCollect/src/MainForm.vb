@@ -50,29 +50,33 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub SaveRunConfig()
         Dim RunClass As Short = If(Rc4.Checked, 4, If(Rc3.Checked, 3, If(Rc2.Checked, 2, 1)))
-        RunCfg.MbRunClass = RunClass : SaveValue("MbRunClass", RunClass)
-        RunCfg.MbSid = CInt(MbSid.Value) : SaveValue("MbSid", CInt(MbSid.Value))
-        RunCfg.MbEid = CInt(MbEid.Value) : SaveValue("MbEid", CInt(MbEid.Value))
-        RunCfg.MbJid = MbJid.Text : SaveValue("MbJid", MbJid.Text)
-        RunCfg.MbUrl = MbUrl.Text : SaveValue("MbUrl", MbUrl.Text)
-        RunCfg.MbRuleid = CInt(Val(MbRuleid.Text)) : SaveValue("MbRuleid", CInt(Val(MbRuleid.Text)))
-        RunCfg.ProxyHost = ProxyHost.Text : SaveValue("ProxyHost", ProxyHost.Text)
-        RunCfg.ProxyPort = CInt(Val(ProxyPort.Text)) : SaveValue("ProxyPort", CInt(Val(ProxyPort.Text)))
-        RunCfg.ProxyUser = ProxyUser.Text : SaveValue("ProxyUser", ProxyUser.Text)
-        RunCfg.ProxyPass = ProxyPass.Text : SaveValue("ProxyPass", ProxyPass.Text)
-        RunCfg.CsNewBook = CsNewBook.Checked : SaveValue("CsNewBook", CsNewBook.Checked)
-        RunCfg.CsEditBook = CsEditBook.Checked : SaveValue("CsEditBook", CsEditBook.Checked)
-        RunCfg.CsDelAll = CsDelAl.Checked : SaveValue("CsDelAll", CsDelAl.Checked)
-        RunCfg.CsLog = CsLog.Checked : SaveValue("CsLog", CsLog.Checked)
-        RunCfg.CsProxy = CsProxy.Checked : SaveValue("CsProxy", CsProxy.Checked)
-        RunCfg.CsTime = CsTime.Checked : SaveValue("CsTime", CsTime.Checked)
-        RunCfg.CsTimeNum = CInt(CsTimeNum.Value) : SaveValue("CsTimeNum", CInt(CsTimeNum.Value))
-        RunCfg.CsConnTimeOut = CInt(CsConnTimeOut.Value) : SaveValue("CsConnTimeOut", CInt(CsConnTimeOut.Value))
-        RunCfg.CsThreadNum = CInt(CsThreadNum.Value) : SaveValue("CsThreadNum", CInt(CsThreadNum.Value))
+        RunCfg.MbRunClass = SaveValue("MbRunClass", RunClass)
+        RunCfg.MbSid = SaveValue("MbSid", CInt(MbSid.Value))
+        RunCfg.MbEid = SaveValue("MbEid", CInt(MbEid.Value))
+        RunCfg.MbJid = SaveValue("MbJid", MbJid.Text)
+        RunCfg.MbUrl = SaveValue("MbUrl", MbUrl.Text)
+        RunCfg.MbRuleid = SaveValue("MbRuleid", CInt(Val(MbRuleid.Text)))
+        RunCfg.ProxyHost = SaveValue("ProxyHost", ProxyHost.Text)
+        RunCfg.ProxyPort = SaveValue("ProxyPort", CInt(Val(ProxyPort.Text)))
+        RunCfg.ProxyUser = SaveValue("ProxyUser", ProxyUser.Text)
+        RunCfg.ProxyPass = SaveValue("ProxyPass", ProxyPass.Text)
+        RunCfg.CsNewBook = SaveValue("CsNewBook", CsNewBook.Checked)
+        RunCfg.CsEditBook = SaveValue("CsEditBook", CsEditBook.Checked)
+        RunCfg.CsDelAll = SaveValue("CsDelAll", CsDelAl.Checked)
+        RunCfg.CsLog = SaveValue("CsLog", CsLog.Checked)
+        RunCfg.CsProxy = SaveValue("CsProxy", CsProxy.Checked)
+        RunCfg.CsTime = SaveValue("CsTime", CsTime.Checked)
+        RunCfg.CsTimeNum = SaveValue("CsTimeNum", CInt(CsTimeNum.Value))
+        RunCfg.CsConnTimeOut = SaveValue("CsConnTimeOut", CInt(CsConnTimeOut.Value))
+        RunCfg.CsThreadNum = SaveValue("CsThreadNum", CInt(CsThreadNum.Value))
     End Sub
 
-    Private Sub SaveValue(ByVal Key As String, ByVal Value As Object)
+    ''' <summary>
+    ''' Writes Value under Key in the RunConfig section of the file at SharedStr.ConfigPath and returns it.
+    ''' </summary>
+    Private Function SaveValue(ByVal Key As String, ByVal Value As Object) As Object
         Ini.WriteValue("RunConfig", Key, CStr(Value), SharedStr.ConfigPath)
-    End Sub
+        Return Value
+    End Function
 
 End Class

@@ -36,6 +36,11 @@ Public Class WizardControl
     End Sub
 
     Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+        For Each StepPanel As WizardStep In WizardSteps
+            StepPanel.Dock = DockStyle.Fill
+            Controls.Add(StepPanel)
+            StepPanel.BringToFront()
+        Next
         ShowStep(0)
         MyBase.OnLoad(e)
     End Sub
@@ -43,11 +48,6 @@ Public Class WizardControl
     Private Sub ShowStep(ByVal StepIndex As Integer)
         Index = StepIndex
         For i As Integer = 0 To WizardSteps.Count - 1
-            If Not Controls.Contains(WizardSteps(i)) Then
-                WizardSteps(i).Dock = DockStyle.Fill
-                Controls.Add(WizardSteps(i))
-                WizardSteps(i).BringToFront()
-            End If
             WizardSteps(i).Visible = (i = Index)
         Next
         BackButton.Enabled = Index > 0

@@ -27,6 +27,8 @@ INSERT INTO Ws_UserBookSave (userid, bookid) SELECT 1, i FROM n;
 INSERT INTO Ws_BookChapter (bookid, chaptertitle) VALUES (2, 'X01');
 INSERT INTO Ws_BookComment (bid, username, bookcomment) VALUES (2, 'reader', 'X02');
 INSERT INTO Ws_UserBookSave (userid, bookid) VALUES (2, 1);
+INSERT INTO Ws_BookInfo (id, booktitle, bookauthor) VALUES (13, '50%_off', 'W13');
+INSERT INTO Ws_BookComment (bid, username, bookcomment) VALUES (3, 'reader', '1<2 <b>');
 ";
 
     readonly string root = Path.Combine(Path.GetTempPath(), "sydefen-" + Guid.NewGuid().ToString("N"));
@@ -150,6 +152,9 @@ public class SiteTests : IClassFixture<Site>
         string html = site.Get("Book/BookSearch.aspx?key=W05");
         Assert.Contains("B05", html);
         Assert.DoesNotContain("B04", html);
+        html = site.Get("Book/BookSearch.aspx?key=%25_");
+        Assert.Contains("50%_off", html);
+        Assert.DoesNotContain("B01", html);
     }
 
     [Fact]
@@ -172,6 +177,14 @@ public class SiteTests : IClassFixture<Site>
     {
         string html = AssertPaged("Book/BookForum.aspx?id=1", "AspNetPager1", new[] { "reader T12", "T03" }, new[] { "T02", "T01" });
         Assert.DoesNotContain("X02", html);
+        Assert.Contains("reader 1&lt;2 &lt;b&gt;", site.Get("Book/BookForum.aspx?id=3"));
+    }
+
+    [Fact]
+    public void DatabaseFileIsNotServed()
+    {
+        var error = Assert.Throws<WebException>(() => site.Get("App_Data/SydeFen.db"));
+        Assert.Equal(HttpStatusCode.NotFound, ((HttpWebResponse)error.Response).StatusCode);
     }
 
     [Fact]

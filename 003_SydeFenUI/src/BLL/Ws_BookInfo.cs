@@ -14,11 +14,12 @@ namespace SydeFen.BLL
         }
 
         /// <summary>
-        /// The books whose title or author holds the key.
+        /// The books whose title or author holds the key; its LIKE wildcards are matched as plain text.
         /// </summary>
         public static DataTable Search(string key)
         {
-            return DbHelperSQL.Query("SELECT id, booktitle, bookauthor FROM Ws_BookInfo WHERE booktitle LIKE @p0 OR bookauthor LIKE @p0 ORDER BY id", "%" + key + "%");
+            string text = key.Replace("\\", "\\\\").Replace("%", "\\%").Replace("_", "\\_").Replace("[", "\\[");
+            return DbHelperSQL.Query("SELECT id, booktitle, bookauthor FROM Ws_BookInfo WHERE booktitle LIKE @p0 ESCAPE '\\' OR bookauthor LIKE @p0 ESCAPE '\\' ORDER BY id", "%" + text + "%");
         }
     }
 }

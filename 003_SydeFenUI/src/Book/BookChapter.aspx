@@ -6,7 +6,7 @@
 <h1>章节列表</h1>
 <form runat="server">
 <asp:Repeater ID="ChapterRepeater" runat="server">
-<ItemTemplate><p><%# Eval("chaptertitle") %> <%# Eval("chaptertime") %></p></ItemTemplate>
+<ItemTemplate><p><%# HttpUtility.HtmlEncode(Eval("chaptertitle")) %> <%# HttpUtility.HtmlEncode(Eval("chaptertime")) %></p></ItemTemplate>
 </asp:Repeater>
 <webdiyer:AspNetPager ID="AspNetPager1" runat="server" OnPageChanged="AspNetPager1_PageChanged" />
 </form>

@@ -6,7 +6,7 @@
 <h1>书评</h1>
 <form runat="server">
 <asp:Repeater ID="ForumRepeater" runat="server">
-<ItemTemplate><p><%# Eval("username") %> <%# Eval("bookcomment") %> <%# Eval("bookcommenttime") %></p></ItemTemplate>
+<ItemTemplate><p><%# HttpUtility.HtmlEncode(Eval("username")) %> <%# HttpUtility.HtmlEncode(Eval("bookcomment")) %> <%# HttpUtility.HtmlEncode(Eval("bookcommenttime")) %></p></ItemTemplate>
 </asp:Repeater>
 <webdiyer:AspNetPager ID="AspNetPager1" runat="server" OnPageChanged="AspNetPager1_PageChanged" />
 </form>

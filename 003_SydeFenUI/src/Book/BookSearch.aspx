@@ -7,7 +7,7 @@
 <form runat="server">
 <asp:Literal ID="Message" runat="server" />
 <asp:Repeater ID="SearchRepeater" runat="server">
-<ItemTemplate><p><%# Eval("booktitle") %> <%# Eval("bookauthor") %></p></ItemTemplate>
+<ItemTemplate><p><%# HttpUtility.HtmlEncode(Eval("booktitle")) %> <%# HttpUtility.HtmlEncode(Eval("bookauthor")) %></p></ItemTemplate>
 </asp:Repeater>
 <webdiyer:AspNetPager ID="AspNetPager1" runat="server" OnPageChanged="AspNetPager1_PageChanged" />
 </form>

@@ -6,7 +6,7 @@
 <h1>最近更新</h1>
 <form runat="server">
 <asp:Repeater ID="UpdateRepeater" runat="server">
-<ItemTemplate><p><%# Eval("booktitle") %> <%# Eval("bookauthor") %> <%# Eval("bookupdatetitle") %> <%# Eval("bookupdatetime") %></p></ItemTemplate>
+<ItemTemplate><p><%# HttpUtility.HtmlEncode(Eval("booktitle")) %> <%# HttpUtility.HtmlEncode(Eval("bookauthor")) %> <%# HttpUtility.HtmlEncode(Eval("bookupdatetitle")) %> <%# HttpUtility.HtmlEncode(Eval("bookupdatetime")) %></p></ItemTemplate>
 </asp:Repeater>
 <webdiyer:AspNetPager ID="AspNetPager1" runat="server" OnPageChanged="AspNetPager1_PageChanged" />
 </form>

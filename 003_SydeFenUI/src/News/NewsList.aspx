@@ -6,7 +6,7 @@
 <h1>新闻列表</h1>
 <form runat="server">
 <asp:Repeater ID="NewsRepeater" runat="server">
-<ItemTemplate><p><%# Eval("newstitle") %> <%# Eval("newstime") %></p></ItemTemplate>
+<ItemTemplate><p><%# HttpUtility.HtmlEncode(Eval("newstitle")) %> <%# HttpUtility.HtmlEncode(Eval("newstime")) %></p></ItemTemplate>
 </asp:Repeater>
 <webdiyer:AspNetPager ID="AspNetPager" runat="server" OnPageChanged="AspNetPager_PageChanged" />
 </form>

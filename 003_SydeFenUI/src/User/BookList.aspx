@@ -6,7 +6,7 @@
 <h1>我的书架</h1>
 <form runat="server">
 <asp:Repeater ID="BookRepeater" runat="server">
-<ItemTemplate><p><%# Eval("booktitle") %> <%# Eval("bookauthor") %> <%# Eval("bookupdatetitle") %></p></ItemTemplate>
+<ItemTemplate><p><%# HttpUtility.HtmlEncode(Eval("booktitle")) %> <%# HttpUtility.HtmlEncode(Eval("bookauthor")) %> <%# HttpUtility.HtmlEncode(Eval("bookupdatetitle")) %></p></ItemTemplate>
 </asp:Repeater>
 <webdiyer:AspNetPager ID="AspNetPager" runat="server" OnPageChanged="AspNetPager_PageChanged" />
 </form>

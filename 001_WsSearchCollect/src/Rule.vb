@@ -14,12 +14,12 @@ Public Class Rule
         isedit = True
         InitializeComponent()
     End Sub
-    Private Sub Rule_Load(ByVal P1 As Object, ByVal P2 As EventArgs) Handles MyBase.Load
+    Private Sub Rule_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         ' rulecharset must hold at least one item, or setting index 0 throws.
         rulecharset.SelectedIndex = 0
     End Sub
 
-    Private Sub isqw_Click(ByVal P1 As Object, ByVal P2 As EventArgs) Handles isqw.Click
+    Private Sub isqw_Click(ByVal sender As Object, ByVal e As EventArgs) Handles isqw.Click
         ' gbooktitle and gvolumeurl stay enabled only while isqw is checked.
         If isqw.Checked Then
             gbooktitle.Enabled = True

@@ -62,7 +62,7 @@ Partial Class MainForm
         Me.Gb3 = New System.Windows.Forms.GroupBox()
         Me.CsNewBook = New System.Windows.Forms.CheckBox()
         Me.CsEditBook = New System.Windows.Forms.CheckBox()
-        Me.CsDelAl = New System.Windows.Forms.CheckBox()
+        Me.CsDelAll = New System.Windows.Forms.CheckBox()
         Me.CsLog = New System.Windows.Forms.CheckBox()
         Me.CsProxy = New System.Windows.Forms.CheckBox()
         Me.CsTime = New System.Windows.Forms.CheckBox()
@@ -324,7 +324,7 @@ Partial Class MainForm
         '
         'Gb3
         '
-        Me.Gb3.Controls.AddRange(New System.Windows.Forms.Control() {Me.CsNewBook, Me.CsEditBook, Me.CsDelAl, Me.CsLog, Me.CsProxy, Me.CsTime, Me.CsTimeNum, Me.Label18, Me.CsConnTimeOut, Me.Label19, Me.CsThreadNum})
+        Me.Gb3.Controls.AddRange(New System.Windows.Forms.Control() {Me.CsNewBook, Me.CsEditBook, Me.CsDelAll, Me.CsLog, Me.CsProxy, Me.CsTime, Me.CsTimeNum, Me.Label18, Me.CsConnTimeOut, Me.Label19, Me.CsThreadNum})
         Me.Gb3.Location = New System.Drawing.Point(12, 210)
         Me.Gb3.Name = "Gb3"
         Me.Gb3.Size = New System.Drawing.Size(616, 100)
@@ -346,12 +346,12 @@ Partial Class MainForm
         Me.CsEditBook.Name = "CsEditBook"
         Me.CsEditBook.Text = "采集入库后续更换原始书籍"
         '
-        'CsDelAl
+        'CsDelAll
         '
-        Me.CsDelAl.AutoSize = True
-        Me.CsDelAl.Location = New System.Drawing.Point(410, 20)
-        Me.CsDelAl.Name = "CsDelAl"
-        Me.CsDelAl.Text = "生成前先删除现有内容"
+        Me.CsDelAll.AutoSize = True
+        Me.CsDelAll.Location = New System.Drawing.Point(410, 20)
+        Me.CsDelAll.Name = "CsDelAll"
+        Me.CsDelAll.Text = "生成前先删除现有内容"
         '
         'CsLog
         '
@@ -635,7 +635,7 @@ Partial Class MainForm
     Friend WithEvents ProxyUser As TextBox
     Friend WithEvents ProxyPort As TextBox
     Friend WithEvents ProxyHost As TextBox
-    Friend WithEvents CsDelAl As CheckBox
+    Friend WithEvents CsDelAll As CheckBox
     Friend WithEvents CsEditBook As CheckBox
     Friend WithEvents CsNewBook As CheckBox
     Friend WithEvents CsProxy As CheckBox

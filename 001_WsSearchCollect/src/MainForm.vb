@@ -62,7 +62,7 @@ Partial Public Class MainForm
         RunCfg.ProxyPass = SaveValue("ProxyPass", ProxyPass.Text)
         RunCfg.CsNewBook = SaveValue("CsNewBook", CsNewBook.Checked)
         RunCfg.CsEditBook = SaveValue("CsEditBook", CsEditBook.Checked)
-        RunCfg.CsDelAll = SaveValue("CsDelAll", CsDelAl.Checked)
+        RunCfg.CsDelAll = SaveValue("CsDelAll", CsDelAll.Checked)
         RunCfg.CsLog = SaveValue("CsLog", CsLog.Checked)
         RunCfg.CsProxy = SaveValue("CsProxy", CsProxy.Checked)
         RunCfg.CsTime = SaveValue("CsTime", CsTime.Checked)

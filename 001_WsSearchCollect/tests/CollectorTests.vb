@@ -14,7 +14,7 @@ Public Class CollectorTests
             Form.Show()
             Form.MbSid.Value = 7
             Form.Rc3.Checked = True
-            Form.CsDelAl.Checked = True
+            Form.CsDelAll.Checked = True
             Form.MbUrl.Text = "http://novels.example/list"
             Form.ProxyPort.Text = "8080"
             Form.Button1.PerformClick()

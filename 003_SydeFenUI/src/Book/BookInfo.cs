@@ -16,14 +16,6 @@ namespace SydeFen.UI.Book
         protected int i;
 
         /// <summary>
-        /// Each request gets a new page instance, so i restarts at zero.
-        /// </summary>
-        public BookInfo()
-        {
-            this.i = 0;
-        }
-
-        /// <summary>
         /// Runs once, before this page type is first used.
         /// </summary>
         static BookInfo()

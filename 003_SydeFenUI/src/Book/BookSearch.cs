@@ -49,12 +49,6 @@ namespace SydeFen.UI.Book
             this.BindSearchResults();
         }
 
-        public BookSearch()
-        {
-            // searchData begins null on each new page instance.
-            this.searchData = null;
-        }
-
         /// <summary>
         /// Runs once, before this page type is first used.
         /// </summary>
